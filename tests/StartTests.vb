@@ -11,4 +11,9 @@ Public Class StartTests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub HelpPageLiesWhereHtmlhelpLooks()
+        Assert.True(System.IO.File.Exists(returnpath() & "\readme.htm"))
+    End Sub
+
 End Class
