@@ -109,8 +109,8 @@ Public Class Form1
         Const acc As String = "àèéìòùuoieea"
         ' Character i of acc is replaced by character 13 - i: à→a, è→e, é→e, ì→i, ò→o, ù→u.
         For i = 1 To 6
-            If Len(s2) > 0 Then s2 = Replace(s2, Mid(acc, i, 1), Mid(acc, 13 - i, 1), 1)
-            If Len(s1) > 0 Then s1 = Replace(s1, Mid(acc, i, 1), Mid(acc, 13 - i, 1), 1)
+            If Len(s2) > 0 Then s2 = Replace(s2, UCase(Mid(acc, i, 1)), UCase(Mid(acc, 13 - i, 1)), 1)
+            If Len(s1) > 0 Then s1 = Replace(s1, Mid(acc, i, 1), Mid(acc, 13 - i, 1), 1, -1, CompareMethod.Text)
         Next
 
         'senza accenti, elimina tutti i caratteri della s1 che non sono lettere
