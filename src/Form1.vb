@@ -356,6 +356,16 @@ trovato:
         Call to5()
     End Sub
 
+    Private Sub ListBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDown
+        ' A right click selects the row under the pointer without loading it, as the tap-and-hold
+        ' did on the device, so that the context menu acts on that row.
+        If e.Button = MouseButtons.Right Then
+            RemoveHandler ListBox1.SelectedIndexChanged, AddressOf ListBox1_SelectedIndexChanged
+            ListBox1.SelectedIndex = ListBox1.IndexFromPoint(e.X, e.Y)
+            AddHandler ListBox1.SelectedIndexChanged, AddressOf ListBox1_SelectedIndexChanged
+        End If
+    End Sub
+
     Private Sub enablemenu(ByVal bol As Boolean)
 
         TextBox4.Enabled = bol
