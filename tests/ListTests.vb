@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class ListTests
     Inherits FormTest
 
@@ -53,7 +51,7 @@ Public Class ListTests
         Save("due", "")
         f.MenuItem4.PerformClick()
         Dim rightClick As New MouseEventArgs(MouseButtons.Right, 1, 5, f.ListBox1.ItemHeight \ 2, 0)
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.ListBox1, {rightClick})
+        GetType(Control).GetMethod("OnMouseDown", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(f.ListBox1, {rightClick})
         Assert.True(f.ListBox1.Visible)
         f.MenuItem16.PerformClick()
         Dim saved As String = System.IO.File.ReadAllText(savedPath)
