@@ -277,9 +277,11 @@ trovato:
             W.Flush()
             W.Close()
 
-        Catch ex As Exception
-            ' Every exception in this block shows this message.
+        Catch ex As IndexOutOfRangeException
+            ' A row beyond the last one myarray holds shows this message.
             MessageBox.Show("non è possibile salvare più di 100 frasi")
+        Catch ex As Exception
+            MessageBox.Show("Errore: " & ex.Message)
         End Try
     End Sub
 
@@ -336,6 +338,7 @@ trovato:
             Loop
             reader.Close()
         Catch ex As Exception
+            reader.Close()
             ' An error before any row is read is silent and leaves acounter at 0.
             If acounter > 0 Then MessageBox.Show("Errore: " & ex.Message.ToString)
         End Try
@@ -476,13 +479,16 @@ trovato:
             W.Close()
 
         Catch ex As Exception
-            MessageBox.Show("non è possibile salvare più di 100 frasi")
+            MessageBox.Show("Errore: " & ex.Message)
         End Try
     End Sub
 
     Private Sub MenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem16.Click
         If ListBox1.SelectedIndex > -1 Then
             deldata(ListBox1.SelectedIndex)
+            ' The row on screen is detached if deleted, or keeps its place as later rows move up.
+            If ListBox1.SelectedIndex = current Then current = -1
+            If ListBox1.SelectedIndex < current Then current -= 1
         End If
         ListBox1.Items.Clear()
         ListBox1.Visible = False

@@ -26,7 +26,7 @@ Module Module1
 
     End Function
     Public Function ByteArrayToStr(ByVal dBytes() As Byte) As String
-        Dim enc As New ASCIIEncoding
+        Dim enc As Encoding = Encoding.GetEncoding("iso-8859-1")
         Return enc.GetString(dBytes, 0, dBytes.Length)
     End Function
     Sub htmlhelp()
@@ -65,7 +65,7 @@ Module Module1
     End Sub
 
     Function StrToByteArray(ByVal str As String) As Byte()
-        Dim EN As New ASCIIEncoding
+        Dim EN As Encoding = Encoding.GetEncoding("iso-8859-1")
         Return EN.GetBytes(str)
     End Function
     Function GetRandomDisplay(ByVal Input As String) As String
@@ -81,7 +81,7 @@ Module Module1
         ' Reorder the bytes
 
         For i = 0 To u
-            j = Int(Rnd() * u)
+            j = Int(Rnd() * (u + 1))
             Swap(A(i), A(j))
         Next
 

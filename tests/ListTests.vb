@@ -57,6 +57,11 @@ Public Class ListTests
         Dim saved As String = System.IO.File.ReadAllText(savedPath)
         Assert.DoesNotContain("""uno""", saved)
         Assert.Contains("""due""", saved)
+        Assert.Equal(0L, current)
+        f.MenuItem4.PerformClick()
+        GetType(Control).GetMethod("OnMouseDown", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(f.ListBox1, {rightClick})
+        f.MenuItem16.PerformClick()
+        Assert.Equal(-1L, current)
     End Sub
 
 End Class

@@ -10,6 +10,7 @@ Public Class OptionTests
         Assert.True(f.MenuItem11.Checked)
         f.MenuItem12.PerformClick()
         Assert.Equal("Maanr", GetSortDisplay(f.TextBox6.Text))
+        Assert.Equal("azè", GetSortDisplay("èza"))
         Assert.True(f.MenuItem12.Checked)
         Assert.False(f.MenuItem11.Checked)
         f.MenuItem10.PerformClick()
