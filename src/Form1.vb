@@ -106,16 +106,15 @@ Public Class Form1
         len2 = Len(s2)
 
         'eliminiamo gli accenti da entrambe le stringhe da esaminare
-        Const acc As String = "àèéìòùuoieea"
-        ' Character i of acc is replaced by character 13 - i: à→a, è→e, é→e, ì→i, ò→o, ù→u.
-        For i = 1 To 6
-            If Len(s2) > 0 Then s2 = Replace(s2, UCase(Mid(acc, i, 1)), UCase(Mid(acc, 13 - i, 1)), 1)
-            If Len(s1) > 0 Then s1 = Replace(s1, Mid(acc, i, 1), Mid(acc, 13 - i, 1), 1, -1, CompareMethod.Text)
+        ' Character i of unify is replaced by character 13 - i: à→a, è→e, é→e, ì→i, ò→o, ù→u.
+        For i = 1 To lunify
+            If Len(s2) > 0 Then s2 = Replace(s2, UCase(Mid(unify, i, 1)), UCase(Mid(unify, 13 - i, 1)), 1)
+            If Len(s1) > 0 Then s1 = Replace(s1, Mid(unify, i, 1), Mid(unify, 13 - i, 1), 1, -1, CompareMethod.Text)
         Next
 
         'senza accenti, elimina tutti i caratteri della s1 che non sono lettere
         For trav = 1 To len1
-            If InStr("ABCDEFGHIJKLMNOPQRSTUVWXYZàèéìòù", UCase(Mid(s1, trav, 1))) = 0 Then
+            If InStr(admit, UCase(Mid(s1, trav, 1))) = 0 Then
                 ' Each non-letter becomes exactly one space, so s1 keeps its length and trav stays
                 ' aligned. Earlier copies of the same character are already spaces, so the first
                 ' match is the one at trav.
@@ -128,7 +127,7 @@ Public Class Form1
             ' With an empty phrase this loop never runs and trav ends at 1 = len1 + 1, so every
             ' anagram character is blanked, spaces included.
             For trav = 1 To len1
-                If InStr("ABCDEFGHIJKLMNOPQRSTUVWXYZàèéìòù", Mid(s2, i, 1)) > 0 Then
+                If InStr(admit, Mid(s2, i, 1)) > 0 Then
                     If Mid(s2, i, 1) = UCase(Mid(s1, trav, 1)) Then
                         ' Blanking only the first match uses up one phrase letter, so a letter
                         ' typed twice needs two copies in the phrase.
@@ -340,7 +339,7 @@ trovato:
         Catch ex As Exception
             reader.Close()
             ' An error before any row is read is silent and leaves acounter at 0.
-            If acounter > 0 Then MessageBox.Show("Errore: " & ex.Message.ToString)
+            If acounter > 0 Then MessageBox.Show("Errore: " & ex.Message)
         End Try
     End Sub
 
