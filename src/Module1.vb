@@ -9,7 +9,7 @@ Module Module1
     Public acounter As Long = 0
 
     Public current As Long = -1
-    'Related to the sort (i need this information in bee.vb
+    'Related to the sort (i need this information in Form1.vb
 
     Public sortorder As String = "naturale"
     'Colour of the back in the menu of the program 
@@ -17,12 +17,12 @@ Module Module1
 
     Function returnpath() As String
 
-        Dim pluto = System.Reflection.Assembly.GetExecutingAssembly
+        Dim executingAssembly = System.Reflection.Assembly.GetExecutingAssembly
         ' The first module's full path is the executable file, and GetDirectoryName strips the
         ' file name so only the folder is returned.
-        Dim pippo As String = pluto.GetModules()(0).FullyQualifiedName
+        Dim exePath As String = executingAssembly.GetModules()(0).FullyQualifiedName
 
-        Return System.IO.Path.GetDirectoryName(pippo)
+        Return System.IO.Path.GetDirectoryName(exePath)
 
     End Function
     Public Function ByteArrayToStr(ByVal dBytes() As Byte) As String
